@@ -297,7 +297,7 @@ Public Class frmSelectAni
                 ' registry write. A stored path is therefore only written for a file that could be
                 ' opened at that moment.
                 myStream = openFileDialog.OpenFile()
-                If (Not (myStream) Is Nothing) Then
+                If myStream IsNot Nothing Then
                     'Stores the image location and shows the image in the picturebox
                     My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\ClickoMatic\", "picCustomLoc", openFileDialog.FileName)
                     ' Loading by path leaves the file on disk as the source, and the image is
@@ -310,7 +310,7 @@ Public Class frmSelectAni
                 MessageBox.Show("Cannot read file from disk. Original error: " & Ex.Message)
             Finally
                 ' Check this again, since we need to make sure we didn't throw an exception on open.
-                If (Not (myStream) Is Nothing) Then
+                If myStream IsNot Nothing Then
                     ' Closes the test stream in every case, so the file is not held open while
                     ' picCustom loads it by path.
                     myStream.Close()
