@@ -31,7 +31,7 @@ Module CheckRegistry
             frmMain.picProgress.Image = My.Resources.hallowpc
         ElseIf My.Computer.Registry.GetValue(keyName, "pic5", Nothing) = "True" Then
             frmSelectAni.rb5.Checked = True
-            frmMain.picProgress.Image = My.Resources.SquareAno
+            frmMain.picProgress.Image = My.Resources.SquareAni
         ElseIf My.Computer.Registry.GetValue(keyName, "pic6", Nothing) = "True" Then
             frmSelectAni.rb6.Checked = True
             frmMain.picProgress.Image = My.Resources.GoldAni

@@ -224,7 +224,7 @@ Partial Class frmSelectAni
         '
         Me.pic5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.pic5.Enabled = False
-        Me.pic5.Image = My.Resources.Resources.SquareAno
+        Me.pic5.Image = My.Resources.Resources.SquareAni
         Me.pic5.Location = New System.Drawing.Point(490, 12)
         Me.pic5.Name = "pic5"
         Me.pic5.Size = New System.Drawing.Size(95, 140)

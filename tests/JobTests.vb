@@ -32,7 +32,7 @@ Public Class JobTests
     <InlineData("pic2", "rb2", "computergirl")>
     <InlineData("pic3", "rb3", "Garfield")>
     <InlineData("pic4", "rb4", "hallowpc")>
-    <InlineData("pic5", "rb5", "SquareAno")>
+    <InlineData("pic5", "rb5", "SquareAni")>
     <InlineData("pic6", "rb6", "GoldAni")>
     <InlineData("pic7", "rb7", "BlueAni")>
     <InlineData("pic8", "rb8", "WeirdAni")>

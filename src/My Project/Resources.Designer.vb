@@ -41,9 +41,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property SquareAno() As Global.System.Drawing.Bitmap
+        Friend ReadOnly Property SquareAni() As Global.System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("SquareAno"), Global.System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("SquareAni"), Global.System.Drawing.Bitmap)
             End Get
         End Property
 
